@@ -35,9 +35,9 @@ Public Class Form1
 
     'Standard timer Tick event
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        ' Ticks divided by ticks-per-ms and then by 1000; e.g. 25,000,000 ticks at 10000 per ms
-        ' shows 000002.5000.
-        Results.Text = Format(Math.Round(sw.ElapsedTicks / mFrequency / 1000, 4), "000000.0000")
+        ' Ticks divided by ticks-per-ms gives milliseconds; e.g. 25,000,000 ticks at 10000 per ms
+        ' shows 002500.0000.
+        Results.Text = Format(Math.Round(sw.ElapsedTicks / mFrequency, 4), "000000.0000")
     End Sub
 
     'Reset timer if changed
@@ -68,7 +68,7 @@ Public Class Form1
 
     'VSProTimer.Timer Tick Event
     Private Sub Protimer_Tick(ByVal Result As VSProTimer.Timer.Status) Handles Protimer.Tick
-        Results.Text = Format(Math.Round(sw.ElapsedTicks / mFrequency / 1000, 4), "000000.0000")
+        Results.Text = Format(Math.Round(sw.ElapsedTicks / mFrequency, 4), "000000.0000")
     End Sub
 
     'Add your license here

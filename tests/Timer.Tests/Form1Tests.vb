@@ -36,11 +36,14 @@ Public Class Form1Tests
     Public Sub StandardTimerShowsAGrowingElapsedTimeUntilStopped()
         Using form As Form1 = OpenForm()
             form.RadioButton3.Checked = True
+            Dim watch As Stopwatch = Stopwatch.StartNew()
             form.BtStart.PerformClick()
             Assert.Equal("Stop", form.BtStart.Text)
+            Threading.Thread.Sleep(50)   'no tick is handled while the test sleeps
             Assert.True(WaitFor(Function() form.Results.Text <> "00000.0000", 2000))
             Dim first As String = form.Results.Text
             Assert.Matches(Elapsed, first)
+            Assert.InRange(CDbl(first), 50, watch.Elapsed.TotalMilliseconds)   'milliseconds, as its label says
             Assert.True(WaitFor(Function() form.Results.Text <> first, 2000))
             Assert.True(CDbl(form.Results.Text) > CDbl(first))
 
@@ -77,7 +80,7 @@ Public Class Form1Tests
             Dim tick As MethodInfo = GetType(Form1).GetMethod("Protimer_Tick", BindingFlags.NonPublic Or BindingFlags.Instance)
             tick.Invoke(form, {Activator.CreateInstance(tick.GetParameters()(0).ParameterType)})
             Assert.Matches(Elapsed, form.Results.Text)
-            Assert.True(CDbl(form.Results.Text) > 0)
+            Assert.True(CDbl(form.Results.Text) >= 20)
 
             form.BtStart.PerformClick()
             Assert.Equal("Start", form.BtStart.Text)
